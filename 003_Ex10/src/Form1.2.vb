@@ -1,0 +1,46 @@
+Imports System.Math
+Imports System.Windows.Forms
+
+Public Class Form1
+    Private _Graphic As Graphics
+    Private _Pen As Pen
+    Private _UserMath As UserMath
+
+    Private Sub Form1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
+        _Graphic = MyBase.CreateGraphics
+        _Pen = New Pen(Color.Green)
+
+        _UserMath = New UserMath(100)
+
+        drawSetup()
+
+    End Sub
+
+    Private Sub drawSetup()
+        Dim i As Integer
+        Dim n As Integer
+        y(1) = 1
+        y(2) = 2
+
+        For i = 1 To 5
+            ' With y(1)=1, y(2)=2, line i runs at height 2 * i * scale.
+            _Graphic.DrawLine(Pens.Black, 0, i * y(1) * y(2) * scale, y(2) * scale, i * y(1) * y(2) * scale)
+            _Graphic.DrawLine(Pens.Black, i * y(1) * scale, 0, i * y(1) * y(2) * scale, y(2) * scale)
+
+        Next
+        For i = 1 To 10
+
+            n = 100
+
+            For j = 1 To n
+                ' VB / divides as Double, so j / n stays fractional; each segment steps 2 * scale
+                ' / 100 on both axes.
+                _Graphic.DrawLine(Pens.Black, j / n * y(1) * y(2) * scale, i / n * y(1) * y(2) * scale, (j + 1) / n * y(1) * y(2) * scale, (i + 1) / n * y(1) * y(2) * scale)
+
+            Next
+
+
+        Next
+
+    End Sub
+End Class
