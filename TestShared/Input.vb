@@ -1,0 +1,24 @@
+Imports System.Reflection
+
+''' <summary>
+''' Input as a user gives it: each event runs through the control's own On... method, so the
+''' program's handlers run as they do for a real key or click.
+''' </summary>
+Public Module Input
+    ''' <summary>Raises an event that carries no data, such as Click, DoubleClick or Tick.</summary>
+    Public Sub Raise(ByVal target As Object, ByVal name As String)
+        target.GetType().GetMethod("On" & name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Types keys into a box: each one runs the KeyPress handlers, and a printable key that they
+    ''' do not swallow is added to the text.
+    ''' </summary>
+    Public Sub Press(ByVal box As Control, ByVal keys As String)
+        For Each key As Char In keys
+            Dim e As New KeyPressEventArgs(key)
+            box.GetType().GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {e})
+            If Not e.Handled AndAlso Not Char.IsControl(key) Then box.Text &= key
+        Next
+    End Sub
+End Module
