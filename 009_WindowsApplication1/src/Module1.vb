@@ -5,4 +5,9 @@ Module Module1
     ''' </summary>
     Public frm3 As Form3
     Public x As Integer
+
+    Public Sub Main()
+        frm3 = New Form3()
+        Application.Run(frm3)
+    End Sub
 End Module
