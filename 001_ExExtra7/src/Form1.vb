@@ -40,10 +40,10 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This also handles the add and remove buttons, so the statistics are redone on every change
-    ''' to the lists.
+    ''' This also handles the add button, and Remover calls it once the row is gone, so the
+    ''' statistics are redone on every change to the lists.
     ''' </summary>
-    Private Sub bt_estat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdicionar.Click, btnRemover.Click, bt_estat.Click
+    Private Sub bt_estat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdicionar.Click, bt_estat.Click
         Dim S, H As Integer
         Dim Soma As Double
         Dim M, solt, divor As Integer
@@ -103,10 +103,13 @@ Public Class Form1
     End Sub
 
     Private Sub bt_rem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemover.Click
-        lstNome.Items.Remove(lstNome.SelectedItem)
-        lstIdade.Items.Remove(lstIdade.SelectedItem)
-        lstSexo.Items.Remove(lstSexo.SelectedItem)
-        lstEstCiv.Items.Remove(lstEstCiv.SelectedItem)
+        ' Removing a row clears the selection of all four lists, so its index is kept first.
+        Dim i As Integer = lstNome.SelectedIndex
+        lstNome.Items.RemoveAt(i)
+        lstIdade.Items.RemoveAt(i)
+        lstSexo.Items.RemoveAt(i)
+        lstEstCiv.Items.RemoveAt(i)
+        bt_estat_Click(sender, e)
     End Sub
 
     ''' <summary>
@@ -117,6 +120,7 @@ Public Class Form1
         lstIdade.SelectedIndex = lstNome.SelectedIndex
         lstSexo.SelectedIndex = lstNome.SelectedIndex
         lstEstCiv.SelectedIndex = lstNome.SelectedIndex
+        btnRemover.Enabled = lstNome.SelectedIndex <> -1
     End Sub
 
     Private Sub lb_idade_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstIdade.SelectedIndexChanged

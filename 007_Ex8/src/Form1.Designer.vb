@@ -38,6 +38,8 @@ Partial Class Form1
         Me.TextBox1 = New System.Windows.Forms.TextBox
         Me.ListBox1 = New System.Windows.Forms.ListBox
         Me.Label5 = New System.Windows.Forms.Label
+        Me.bt_rem = New System.Windows.Forms.Button
+        Me.bt_atl = New System.Windows.Forms.Button
         Me.gb_pesquisa.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -70,6 +72,24 @@ Partial Class Form1
         Me.bt_add.TabIndex = 3
         Me.bt_add.Text = "Add"
         Me.bt_add.UseVisualStyleBackColor = True
+        '
+        'bt_rem
+        '
+        Me.bt_rem.Location = New System.Drawing.Point(262, 110)
+        Me.bt_rem.Name = "bt_rem"
+        Me.bt_rem.Size = New System.Drawing.Size(75, 23)
+        Me.bt_rem.TabIndex = 13
+        Me.bt_rem.Text = "Remover"
+        Me.bt_rem.UseVisualStyleBackColor = True
+        '
+        'bt_atl
+        '
+        Me.bt_atl.Location = New System.Drawing.Point(343, 110)
+        Me.bt_atl.Name = "bt_atl"
+        Me.bt_atl.Size = New System.Drawing.Size(75, 23)
+        Me.bt_atl.TabIndex = 14
+        Me.bt_atl.Text = "Atualizar"
+        Me.bt_atl.UseVisualStyleBackColor = True
         '
         'Label1
         '
@@ -221,6 +241,8 @@ Partial Class Form1
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.bt_add)
+        Me.Controls.Add(Me.bt_rem)
+        Me.Controls.Add(Me.bt_atl)
         Me.Controls.Add(Me.txt_fabric)
         Me.Controls.Add(Me.txt_ano)
         Me.Controls.Add(Me.txt_carro)
@@ -254,5 +276,7 @@ Partial Class Form1
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents bt_rem As System.Windows.Forms.Button
+    Friend WithEvents bt_atl As System.Windows.Forms.Button
 
 End Class

@@ -65,10 +65,12 @@ Public Class Form1
         lb_ano.SelectedIndex = lb_fabric.SelectedIndex
     End Sub
 
-    Private Sub bt_rem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        lb_carro.Items.RemoveAt((lb_carro.SelectedIndex))
-        lb_ano.Items.RemoveAt((lb_ano.SelectedIndex) + 1)
-        lb_fabric.Items.RemoveAt((lb_fabric.SelectedIndex) + 1)
+    Private Sub bt_rem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_rem.Click
+        ' Removing from lb_carro clears the selection of all three lists, so the index is kept first.
+        Dim i As Integer = lb_carro.SelectedIndex
+        lb_carro.Items.RemoveAt(i)
+        lb_ano.Items.RemoveAt(i)
+        lb_fabric.Items.RemoveAt(i)
     End Sub
 
     Private Sub bt_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_ok.Click
@@ -80,7 +82,7 @@ Public Class Form1
         Next
     End Sub
 
-    Private Sub bt_atl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub bt_atl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_atl.Click
         lb_carro.Items(lb_carro.SelectedIndex) = txt_carro.Text
         lb_ano.Items(lb_ano.SelectedIndex) = txt_ano.Text
         lb_fabric.Items(lb_fabric.SelectedIndex) = txt_fabric.Text

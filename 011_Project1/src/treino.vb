@@ -8,11 +8,11 @@ Public Class treino
     Private Sub cmdAdiciona_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdiciona.Click
         lstNome.Items.Add(txtNome.Text)
         lstIdade.Items.Add(numIdade.Value)
+        cmdLimpar_Click(sender, e)
         txtQtd.Text = lstNome.Items.Count
         Soma = Soma + Convert.ToSingle(numIdade.Value)
         ' Ages 20 and 31 give Soma 51, shown to two decimals as 25.50.
         txtMedia.Text = FormatNumber(Soma / lstIdade.Items.Count, 2)
-        cmdLimpar_Click(sender, e)
     End Sub
     Private Sub cmdRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRemove.Click
         ' Under Option Strict Off, no selection gives Nothing, which equals "" here, so nothing is
@@ -21,15 +21,15 @@ Public Class treino
             If MsgBox("Confirma", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Deseja Excluir?") = MsgBoxResult.Yes Then
                 Dim Idade As Integer = lstIdade.SelectedItem
                 Soma = Soma - Convert.ToSingle(numIdade.Value)
-                txtMedia.Text = FormatNumber(Soma / lstIdade.Items.Count, 2)
                 ' lstIdade is removed first because it uses lstNome.SelectedIndex, and removing
                 ' from lstNome first would shift that selection.
                 lstIdade.Items.RemoveAt(lstNome.SelectedIndex)
                 lstNome.Items.RemoveAt(lstNome.SelectedIndex)
+                cmdLimpar_Click(sender, e)
+                txtMedia.Text = FormatNumber(Soma / lstIdade.Items.Count, 2)
             End If
         End If
         txtQtd.Text = lstNome.Items.Count
-        cmdLimpar_Click(sender, e)
     End Sub
     Private Sub lstNome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstNome.Click
         ' Both lists are parallel, so the same index is the same person in each.
