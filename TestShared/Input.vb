@@ -5,9 +5,10 @@ Imports System.Reflection
 ''' program's handlers run as they do for a real key or click.
 ''' </summary>
 Public Module Input
-    ''' <summary>Raises an event that carries no data, such as Click, DoubleClick or Tick.</summary>
-    Public Sub Raise(ByVal target As Object, ByVal name As String)
-        target.GetType().GetMethod("On" & name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})
+    ''' <summary>Raises an event, such as Click, Tick or Paint, with its data (none by default).</summary>
+    Public Sub Raise(ByVal target As Object, ByVal name As String, Optional ByVal args As EventArgs = Nothing)
+        If args Is Nothing Then args = EventArgs.Empty
+        target.GetType().GetMethod("On" & name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
     End Sub
 
     ''' <summary>
@@ -17,7 +18,7 @@ Public Module Input
     Public Sub Press(ByVal box As Control, ByVal keys As String)
         For Each key As Char In keys
             Dim e As New KeyPressEventArgs(key)
-            box.GetType().GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {e})
+            Raise(box, "KeyPress", e)
             If Not e.Handled AndAlso Not Char.IsControl(key) Then box.Text &= key
         Next
     End Sub

@@ -1,10 +1,14 @@
 Imports System.Math
 Imports System.Windows.Forms
 
-Public Class Form1
+Partial Public Class Form1
     Private _Graphic As Graphics
     Private _Pen As Pen
     Private _UserMath As UserMath
+    ''' <summary>The two factors of the grid's spacing, set in drawSetup.</summary>
+    Private y(2) As Single
+    ''' <summary>Pixels per grid unit: the grid spans 10 units, so it stays inside the form.</summary>
+    Private Shadows scale As Single = 30
 
     Private Sub Form1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         _Graphic = MyBase.CreateGraphics
@@ -18,7 +22,7 @@ Public Class Form1
 
     Private Sub drawSetup()
         Dim i As Integer
-        Dim n As Integer
+        Dim n As Single
         y(1) = 1
         y(2) = 2
 
@@ -33,8 +37,8 @@ Public Class Form1
             n = 100
 
             For j = 1 To n
-                ' VB / divides as Double, so j / n stays fractional; each segment steps 2 * scale
-                ' / 100 on both axes.
+                ' n is a Single, so j / n stays fractional and DrawLine takes Singles; each segment
+                ' steps 2 * scale / 100 on both axes.
                 _Graphic.DrawLine(Pens.Black, j / n * y(1) * y(2) * scale, i / n * y(1) * y(2) * scale, (j + 1) / n * y(1) * y(2) * scale, (i + 1) / n * y(1) * y(2) * scale)
 
             Next

@@ -253,7 +253,7 @@ Partial Class Form1
         Me.Controls.Add(Me.txt_qtdpend)
         Me.Controls.Add(Me.txt_qtdocorre)
         Me.Name = "Form1"
-        Me.Text = "Form1"
+        Me.Text = "Ex10"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -1,4 +1,4 @@
-Public Class Form1
+Partial Public Class Form1
 
     Dim cont, i As Integer
 
@@ -19,11 +19,12 @@ Public Class Form1
 
     Private Sub masc_data_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles masc_data.Validating
         ' MaskCompleted only checks that every digit of 00/00/0000 is filled, not that the date
-        ' exists; SelectAll lets the retyped date replace the old one.
+        ' exists; SelectAll lets the retyped date replace the old one. The focus is still moving
+        ' while this runs, so it is set once that move is done.
         If masc_data.MaskCompleted = True Then
-            txt_solic.Focus()
+            BeginInvoke(New MethodInvoker(AddressOf txt_solic.Focus))
         Else
-            masc_data.Focus()
+            BeginInvoke(New MethodInvoker(AddressOf masc_data.Focus))
             masc_data.SelectAll()
         End If
     End Sub

@@ -1,0 +1,94 @@
+Imports Ex10
+
+Public Class Form1Tests
+    Private Shared Function Opened() As Form1
+        Dim form As New Form1()
+        form.Show()
+        Return form
+    End Function
+
+    Private Shared Sub AddCall(ByVal form As Form1, ByVal requester As String, ByVal high As Boolean)
+        form.txt_solic.Text = requester
+        form.txt_ocorre.Text = "queda de energia"
+        form.cbx_prio.Checked = high
+        Press(form.txt_ocorre, vbCr)
+    End Sub
+
+    Private Shared Function Counts(ByVal form As Form1) As String()
+        Return {form.txt_qtdocorre.Text, form.txt_qtdpend.Text, form.txt_qtdpa.Text, form.txt_qtdpb.Text}
+    End Function
+
+    <Fact>
+    Public Sub AnIncompleteDateTakesTheFocusBackAndACompleteOneGoesOnToSolicitante()
+        Using form = Opened()
+            form.masc_data.Focus()
+            form.masc_data.Text = "1203"
+            form.txt_ocorre.Focus()
+            Application.DoEvents()
+            Assert.Same(form.masc_data, form.ActiveControl)
+            Assert.Equal(form.masc_data.Mask.Length, form.masc_data.SelectionLength)
+
+            form.masc_data.Text = "12032026"
+            form.txt_ocorre.Focus()
+            Application.DoEvents()
+            Assert.Same(form.txt_solic, form.ActiveControl)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EnterInSolicitanteMovesOnOnlyWithTextAndBothNamesAreUpperCased()
+        Using form = Opened()
+            form.txt_solic.Focus()
+            Press(form.txt_solic, vbCr)
+            Assert.Same(form.txt_solic, form.ActiveControl)
+            Press(form.txt_solic, "ana" & vbCr)
+            Assert.Same(form.txt_ocorre, form.ActiveControl)
+            Assert.Equal("ANA", form.txt_solic.Text)
+
+            Press(form.txt_ocorre, "falta luz")
+            form.txt_solic.Focus()
+            Assert.Equal("FALTA LUZ", form.txt_ocorre.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EnterInOcorrenciaAddsAPendingRowWithItsPriority()
+        Using form = Opened()
+            AddCall(form, "ANA", True)
+            AddCall(form, "BIA", False)
+            AddCall(form, "CAU", True)
+            Dim first = form.lv_1.Items(0)
+            Assert.Equal({form.lbl_hora.Text, "ANA", "queda de energia", "X"}, first.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(cell) cell.Text))
+            Assert.Equal({0, 1, 0}, form.lv_1.Items.Cast(Of ListViewItem)().Select(Function(row) row.ImageIndex))
+            Assert.Equal({"3", "3", "2", "1"}, Counts(form))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AClickTogglesThePendingMarkOfTheSelectedRow()
+        Using form = Opened()
+            AddCall(form, "ANA", True)
+            AddCall(form, "BIA", False)
+            AddCall(form, "CAU", True)
+            form.lv_1.Items(1).Selected = True
+            Raise(form.lv_1, "Click")
+            Assert.Equal("", form.lv_1.Items(1).SubItems(3).Text)
+            Assert.Equal("2", form.txt_qtdpend.Text)
+            Raise(form.lv_1, "Click")
+            Assert.Equal("X", form.lv_1.Items(1).SubItems(3).Text)
+            Assert.Equal("3", form.txt_qtdpend.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheFormPaintsItsGridAndSairClosesIt()
+        Using form = Opened()
+            Assert.Equal("Ex10", form.Text)
+            Using surface = form.CreateGraphics()
+                Raise(form, "Paint", New PaintEventArgs(surface, form.ClientRectangle))
+            End Using
+            form.bt_sair.PerformClick()
+            Assert.False(form.Visible)
+        End Using
+    End Sub
+End Class
