@@ -1,15 +1,6 @@
-Imports System.Globalization
-Imports System.Threading
 Imports Ex_Extra_7
 
 Public Class Form1Tests
-    Private Shared Function Opened() As Form1
-        Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
-        Dim form As New Form1()
-        form.Show()
-        Return form
-    End Function
-
     Private Shared Sub Add(ByVal form As Form1, ByVal name As String, ByVal age As String, ByVal man As Boolean, ByVal status As String)
         form.txt_nome.Text = name
         form.txt_idade.Text = age
@@ -29,7 +20,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub TheNameTakesLettersAndSpacesAndIsUpperCasedOnLeaving()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             form.txt_nome.Focus()
             Press(form.txt_nome, "ana 1!b")
             Assert.Equal("ana b", form.txt_nome.Text)
@@ -40,7 +31,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub TheBirthDateGivesTheAgeAndTheHoliday()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             form.dtpNascimento.Value = Date.Today.AddYears(-30)
             Assert.Equal("30", form.txt_idade.Text)
             Dim holidays = {(12, 25, "Natal!"), (1, 1, "Ano Novo"), (9, 7, "Independência!"), (11, 15, "Proclamação da República"), (4, 19, "Dia do Índio!"), (4, 20, "")}
@@ -53,7 +44,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AdicionarNeedsNameAgeAndStatus()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             For Each missing In {"name", "age", "status"}
                 form.txt_nome.Text = If(missing = "name", "", "ANA")
                 form.txt_idade.Text = If(missing = "age", "", "20")
@@ -66,7 +57,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AdicionarAndEstatisticaFillTheStatistics()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             Add(form, "ANA", "20", False, "Casado(a)")
             Add(form, "BRUNO", "31", True, "Solteiro(a)")
             Assert.Equal({"ANA", "BRUNO"}, Rows(form.lstNome))
@@ -78,7 +69,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SelectingARowInAnyListSelectsItInAllFour()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             Add(form, "ANA", "20", False, "Casado(a)")
             Add(form, "BRUNO", "31", True, "Solteiro(a)")
             Assert.False(form.btnRemover.Enabled)
@@ -94,7 +85,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub RemoverTakesTheRowOutOfAllFourAndRedoesTheStatistics()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             Add(form, "ANA", "20", False, "Casado(a)")
             Add(form, "BIA", "40", False, "Separado(a)")
             Add(form, "CAU", "31", True, "Solteiro(a)")

@@ -1,15 +1,9 @@
 Imports ex1
 
 Public Class Form1Tests
-    Private Shared Function Opened() As Form1
-        Dim form As New Form1()
-        form.Show()
-        Return form
-    End Function
-
     <Fact>
     Public Sub TheNameBoxIsGreyWhileItHasTheFocus()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             form.txt_end.Focus()
             form.txt_nome.Focus()
             Assert.Equal(Color.Gainsboro, form.txt_nome.BackColor)
@@ -20,7 +14,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ThePhoneKindNamesThePhoneLabel()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             form.rdb_com.PerformClick()
             Assert.Equal("Telefone Comercial", form.lbl_tel.Text)
             form.rdb_res.PerformClick()
@@ -30,7 +24,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub TheSexColoursItsGroup()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             form.rdb_masc.PerformClick()
             Assert.Equal(Color.SteelBlue, form.gp1.BackColor)
             form.rdb_fem.PerformClick()
@@ -40,7 +34,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub CadastrarConfirmsAndSairCloses()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             Assert.Equal({"Dados Cadastrados com Sucesso"}, Answer(Sub() form.btnCadastrar.PerformClick()))
             form.btnSair.PerformClick()
             Assert.False(form.Visible)

@@ -1,12 +1,6 @@
 Imports Ex10
 
 Public Class Form1Tests
-    Private Shared Function Opened() As Form1
-        Dim form As New Form1()
-        form.Show()
-        Return form
-    End Function
-
     Private Shared Sub AddCall(ByVal form As Form1, ByVal requester As String, ByVal high As Boolean)
         form.txt_solic.Text = requester
         form.txt_ocorre.Text = "queda de energia"
@@ -20,7 +14,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AnIncompleteDateTakesTheFocusBackAndACompleteOneGoesOnToSolicitante()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             form.masc_data.Focus()
             form.masc_data.Text = "1203"
             form.txt_ocorre.Focus()
@@ -37,7 +31,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub EnterInSolicitanteMovesOnOnlyWithTextAndBothNamesAreUpperCased()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             form.txt_solic.Focus()
             Press(form.txt_solic, vbCr)
             Assert.Same(form.txt_solic, form.ActiveControl)
@@ -53,7 +47,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub EnterInOcorrenciaAddsAPendingRowWithItsPriority()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             AddCall(form, "ANA", True)
             AddCall(form, "BIA", False)
             AddCall(form, "CAU", True)
@@ -66,7 +60,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AClickTogglesThePendingMarkOfTheSelectedRow()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             AddCall(form, "ANA", True)
             AddCall(form, "BIA", False)
             AddCall(form, "CAU", True)
@@ -82,7 +76,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub TheFormPaintsItsGridAndSairClosesIt()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             Assert.Equal("Ex10", form.Text)
             Using surface = form.CreateGraphics()
                 Raise(form, "Paint", New PaintEventArgs(surface, form.ClientRectangle))

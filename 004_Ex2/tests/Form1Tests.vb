@@ -1,12 +1,6 @@
 Imports Ex2
 
 Public Class Form1Tests
-    Private Shared Function Opened() As Form1
-        Dim form As New Form1()
-        form.Show()
-        Return form
-    End Function
-
     ''' <summary>Puts the focus in a field, then moves it to the date, whose leaving checks nothing.</summary>
     Private Shared Function Leave(ByVal form As Form1, ByVal field As Control) As List(Of String)
         field.Focus()
@@ -18,7 +12,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub TheFlightKindShowsThePictureAndTheWeightLimit()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             form.rdb_nac.PerformClick()
             Assert.True(form.pb_1.Visible)
             Assert.NotNull(form.pb_1.Image)
@@ -30,7 +24,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AClickShowsThePictureNormalAndADoubleClickStretchesIt()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             form.rdb_nac.PerformClick()
             Raise(form.pb_1, "DoubleClick")
             Assert.Equal(PictureBoxSizeMode.StretchImage, form.pb_1.SizeMode)
@@ -43,7 +37,7 @@ Public Class Form1Tests
     Public Sub AnIncompleteOrEmptyFieldSaysSoAndTakesTheFocusBack()
         Dim messages = {"Preencha o campo hora", "Preencha o campo", "Preencha o campo", "Não vai pô nome não Zé?!", "Preencha o campo Zé", "Preenche Zé!"}
         For n = 0 To messages.Length - 1
-            Using form = Opened()
+            Using form = Shown(Of Form1)()
                 Dim field = {form.mtxt_hora, form.mtxt_num, form.mtxt_cpf, form.txt_nome, form.txt_origem, form.txt_destino}(n)
                 Assert.Equal({messages(n)}, Leave(form, field))
                 Assert.Same(field, form.ActiveControl)
@@ -55,14 +49,14 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub CadastrarConfirms()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             Assert.Equal({"Cadastro Realizado com Sucesso!"}, Answer(Sub() form.bt_cadastrar.PerformClick()))
         End Using
     End Sub
 
     <Fact>
     Public Sub LimparEmptiesTheForm()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             form.rdb_inter.PerformClick()
             form.mtxt_data.Text = "10032026"
             form.mtxt_hora.Text = "1230"
@@ -83,7 +77,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ClosingAsksAndNoKeepsTheFormOpen()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             Assert.Equal({"Vai sai memo?"}, Answer(Sub() form.Close(), DialogResult.No))
             Assert.True(form.Visible)
         End Using

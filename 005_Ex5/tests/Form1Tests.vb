@@ -1,12 +1,6 @@
 Imports Ex5
 
 Public Class Form1Tests
-    Private Shared Function Opened() As Form1
-        Dim form As New Form1()
-        form.Show()
-        Return form
-    End Function
-
     Private Shared Sub Grade(ByVal form As Form1, ByVal name As String, ByVal ParamArray grades() As Integer)
         form.txt_nome.Text = name
         For Each value In grades
@@ -17,7 +11,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AnEmptyNameIsRefusedAndANameIsUpperCased()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             form.txt_nome.Focus()
             Assert.Equal({"Digite o Nome"}, Answer(Sub() form.txt_media.Focus()))
             form.txt_nome.Text = "ana"
@@ -28,7 +22,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AGradeMustBeANumberFromZeroToOneHundred()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             For Each entry In {("abc", "Digite um Nota"), ("101", "Digite uma Nota de 0 a 100!"), ("-1", "Digite uma Nota de 0 a 100!"), ("100", Nothing)}
                 form.txt_nome.Text = "ANA"
                 form.txt_nota.Focus()
@@ -41,7 +35,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub FourGradesGiveTheAverageAndTheStatus()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             Grade(form, "ANA", 70, 71, 72, 70)
             Assert.Equal("71", form.txt_media.Text)
             Assert.Equal("Aprovado", form.txt_status.Text)
@@ -59,7 +53,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub CadastrarListsTheStudentCountsAndClearsTheForm()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             Grade(form, "ANA", 70, 71, 72, 70)
             form.bt_cad.PerformClick()
             Assert.Equal({"Nome: ANA - Média: 71"}, form.lb_2.Items.Cast(Of String)())

@@ -1,12 +1,6 @@
 Imports Ex6
 
 Public Class Form1Tests
-    Private Shared Function Opened() As Form1
-        Dim form As New Form1()
-        form.Show()
-        Return form
-    End Function
-
     ''' <summary>Everything that Situação needs but the grade: age 25, Técnico, Casado, Brasileiro, two skills.</summary>
     Private Shared Sub Fill(ByVal form As Form1)
         Press(form.txt_nome, "ANA" & vbCr)
@@ -21,7 +15,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AnEmptyOrNumericNameIsRefusedAndARealOneUnlocksTheForm()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             Assert.Equal({"Preenchimento Obrigatório!"}, Answer(Sub() Press(form.txt_nome, vbCr)))
             form.txt_nome.Text = "123"
             Assert.Equal({"Preenchimento Obrigatório!"}, Answer(Sub() Press(form.txt_nome, vbCr)))
@@ -37,7 +31,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub TheBirthDateGivesTheAge()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             form.dtp_nasc.Value = Date.Today.AddYears(-25)
             Assert.Equal("25", form.txt_idade.Text)
             form.dtp_nasc.Value = Date.Today.AddYears(-25).AddDays(1)
@@ -47,7 +41,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub TheGradeUnlocksSituacaoOnlyOnceEverythingIsFilled()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             Fill(form)
             form.cbx_bras.Checked = False
             form.Nud_nota.Value = 70
@@ -61,7 +55,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SituacaoScoresTheCandidateAndClearsTheInputs()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             Fill(form)
             form.Nud_nota.Value = 70
             form.Button1.PerformClick()

@@ -1,12 +1,6 @@
 Imports Ex8
 
 Public Class Form1Tests
-    Private Shared Function Opened() As Form1
-        Dim form As New Form1()
-        form.Show()
-        Return form
-    End Function
-
     Private Shared Sub Add(ByVal form As Form1, ByVal car As String, ByVal year As String, ByVal maker As String)
         form.txt_carro.Text = car
         form.txt_ano.Text = year
@@ -16,7 +10,7 @@ Public Class Form1Tests
 
     ''' <summary>Gol, Uno and Ka, with the years and makers named after them.</summary>
     Private Shared Function WithThreeCars() As Form1
-        Dim form = Opened()
+        Dim form = Shown(Of Form1)()
         For Each car In {"Gol", "Uno", "Ka"}
             Add(form, car, car & "Y", car & "F")
         Next
@@ -29,7 +23,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub TheBoxesTakeTheirKindOfKeysAndEnterMovesOn()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             form.txt_carro.Focus()
             Press(form.txt_carro, "Gol1" & vbCr)
             Assert.Same(form.txt_ano, form.ActiveControl)
@@ -43,7 +37,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AddWithAnEmptyFieldIsRefused()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             form.txt_carro.Text = "Gol"
             form.txt_fabric.Text = "VW"
             Assert.Equal({"Preencha todos os campos!"}, Answer(Sub() form.bt_add.PerformClick()))
@@ -53,7 +47,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AddFillsTheThreeListsAndEmptiesTheBoxes()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             Add(form, "Gol", "2010", "VW")
             Assert.Equal({"Gol", "2010", "VW"}, Rows(form))
             Assert.Equal({"", "", ""}, {form.txt_carro.Text, form.txt_ano.Text, form.txt_fabric.Text})
@@ -74,7 +68,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub OkListsEachCarOfTheSearchedName()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             Add(form, "Gol", "2010", "VW")
             Add(form, "Uno", "2012", "Fiat")
             Add(form, "Gol", "2015", "VW")

@@ -4,8 +4,7 @@ Public Class Form1Tests
     Private Shared ReadOnly Due As Date = New Date(2026, 3, 10)
 
     Private Shared Function Opened() As Form1
-        Dim form As New Form1()
-        form.Show()
+        Dim form = Shown(Of Form1)()
         form.Timer1.Stop()
         Return form
     End Function

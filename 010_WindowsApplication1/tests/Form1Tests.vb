@@ -1,15 +1,6 @@
-Imports System.Globalization
-Imports System.Threading
 Imports WindowsApplication1
 
 Public Class Form1Tests
-    Private Shared Function Opened() As Form1
-        Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
-        Dim form As New Form1()
-        form.Show()
-        Return form
-    End Function
-
     Private Shared Sub Add(ByVal form As Form1, ByVal type As String, ByVal amount As Decimal)
         form.cmbTipo.SelectedItem = type
         form.numValor.Value = amount
@@ -18,7 +9,7 @@ Public Class Form1Tests
 
     ''' <summary>Salary 1000 with Luz 100 and Água 50.50.</summary>
     Private Shared Function WithTwoBills() As Form1
-        Dim form = Opened()
+        Dim form = Shown(Of Form1)()
         form.numSal.Value = 1000
         Add(form, "Luz", 100)
         Add(form, "Água", 50.5D)
@@ -27,7 +18,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub LoadingShowsTheMonthAndTheBillTypes()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             Assert.Equal(Date.Today.ToString("MMMM"), form.label1.Text)
             Assert.Equal({"Água", "Luz", "Telefone", "Condomínio", "Extra", "Escola"}, form.cmbTipo.Items.Cast(Of String)())
         End Using
@@ -35,7 +26,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AdicionarWithoutATypeOrAnAmountIsRefused()
-        Using form = Opened()
+        Using form = Shown(Of Form1)()
             form.numValor.Value = 10
             Assert.Equal({"Preencha os campos"}, Answer(Sub() form.Button1.PerformClick()))
             form.cmbTipo.SelectedItem = "Luz"

@@ -1,13 +1,9 @@
-Imports System.Globalization
-Imports System.Threading
 Imports Project1
 
 Public Class TreinoTests
     ''' <summary>The form with the people of the given ages, named after their ages.</summary>
     Private Shared Function WithAges(ByVal ParamArray ages() As Integer) As treino
-        Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
-        Dim form As New treino()
-        form.Show()
+        Dim form = Shown(Of treino)()
         For Each age In ages
             form.txtNome.Text = "P" & age
             form.numIdade.Value = age

@@ -11,8 +11,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub EachPersonIsARowWithTheImageOfTheirSex()
-        Using form As New Form1()
-            form.Show()
+        Using form = Shown(Of Form1)()
             Add(form, "ANA", form.optFem)
             Add(form, "BRUNO", form.optMasc)
             Assert.Equal("2", form.Label5.Text)
@@ -25,8 +24,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub APersonWithNoSexChosenGetsTheSecondImage()
-        Using form As New Form1()
-            form.Show()
+        Using form = Shown(Of Form1)()
             Add(form, "CAU", Nothing)
             Assert.Equal(1, form.ListView1.Items(0).ImageIndex)
             Assert.Equal("1", form.Label5.Text)

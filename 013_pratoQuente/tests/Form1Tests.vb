@@ -3,8 +3,7 @@ Imports prato_Quente
 Public Class Form1Tests
     <Fact>
     Public Sub ChoosingADishShowsItsSideAndPrice()
-        Using form As New Form1()
-            form.Show()
+        Using form = Shown(Of Form1)()
             Assert.Equal({"Picanha", "Dobradinha", "Camarão na Moranga"}, form.cmbPratos.Items.Cast(Of String)())
 
             form.cmbPratos.SelectedItem = "Dobradinha"
