@@ -8,6 +8,15 @@ Public Class Form1Tests
         Press(form.txt_ocorre, vbCr)
     End Sub
 
+    ''' <summary>Calls of ANA (high priority), BIA (low) and CAU (high).</summary>
+    Private Shared Function WithThreeCalls() As Form1
+        Dim form = Shown(Of Form1)()
+        AddCall(form, "ANA", True)
+        AddCall(form, "BIA", False)
+        AddCall(form, "CAU", True)
+        Return form
+    End Function
+
     Private Shared Function Counts(ByVal form As Form1) As String()
         Return {form.txt_qtdocorre.Text, form.txt_qtdpend.Text, form.txt_qtdpa.Text, form.txt_qtdpb.Text}
     End Function
@@ -47,10 +56,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub EnterInOcorrenciaAddsAPendingRowWithItsPriority()
-        Using form = Shown(Of Form1)()
-            AddCall(form, "ANA", True)
-            AddCall(form, "BIA", False)
-            AddCall(form, "CAU", True)
+        Using form = WithThreeCalls()
             Dim first = form.lv_1.Items(0)
             Assert.Equal({form.lbl_hora.Text, "ANA", "queda de energia", "X"}, first.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(cell) cell.Text))
             Assert.Equal({0, 1, 0}, form.lv_1.Items.Cast(Of ListViewItem)().Select(Function(row) row.ImageIndex))
@@ -60,10 +66,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AClickTogglesThePendingMarkOfTheSelectedRow()
-        Using form = Shown(Of Form1)()
-            AddCall(form, "ANA", True)
-            AddCall(form, "BIA", False)
-            AddCall(form, "CAU", True)
+        Using form = WithThreeCalls()
             form.lv_1.Items(1).Selected = True
             Raise(form.lv_1, "Click")
             Assert.Equal("", form.lv_1.Items(1).SubItems(3).Text)

@@ -20,15 +20,21 @@ Public Class Form1Tests
         form.bt_add.PerformClick()
     End Sub
 
+    ''' <summary>Luz, month 1, 100, paid, and Água, month 1, 50, not paid, both due on Due.</summary>
+    Private Shared Function WithTwoExpenses() As Form1
+        Dim form = Opened()
+        Add(form, "Luz", "1", "100", True)
+        Add(form, "Água", "1", "50", False)
+        Return form
+    End Function
+
     Private Shared Function Totals(ByVal form As Form1) As String()
         Return {form.txt_vpagas.Text, form.txt_qpagas.Text, form.txt_vnpagas.Text, form.txt_qnpagas.Text, form.txt_ttotal.Text, form.txt_qtotal.Text}
     End Function
 
     <Fact>
     Public Sub AddedExpensesAreListedAndTotalled()
-        Using form = Opened()
-            Add(form, "Luz", "1", "100", True)
-            Add(form, "Água", "1", "50", False)
+        Using form = WithTwoExpenses()
             Assert.Equal({"Luz", "Água"}, form.lb_1.Items.Cast(Of String)())
             Assert.Equal({"100", "1", "50", "1", "150", "2"}, Totals(form))
         End Using
@@ -56,9 +62,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SelectingAnExpenseFillsTheFields()
-        Using form = Opened()
-            Add(form, "Luz", "1", "100", True)
-            Add(form, "Água", "2", "50", False)
+        Using form = WithTwoExpenses()
             form.lb_1.SelectedIndex = 0
             Assert.Equal("Luz", form.txt_despesa.Text)
             Assert.Equal("1", form.txt_mes.Text)
@@ -70,9 +74,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AtualizarChangesTheSelectedExpense()
-        Using form = Opened()
-            Add(form, "Luz", "1", "100", True)
-            Add(form, "Água", "1", "50", False)
+        Using form = WithTwoExpenses()
             form.lb_1.SelectedIndex = 1
             form.txt_despesa.Text = "Gás"
             form.masc_valor.Text = "70"
@@ -85,9 +87,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub PesquisarListsTheExpensesDueThatDay()
-        Using form = Opened()
-            Add(form, "Luz", "1", "100", True)
-            Add(form, "Água", "1", "50", False)
+        Using form = WithTwoExpenses()
             form.dtp_data.Value = Due
             form.bt_pesquisar.PerformClick()
             Assert.Equal({"Luz Paga", "Água Não Paga"}, form.lb_2.Items.Cast(Of String)())
