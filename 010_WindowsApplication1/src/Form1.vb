@@ -28,7 +28,7 @@ Public Class Form1
             lstTipo.Items.Add(cmbTipo.Text)
             soma += numValor.Value
 
-            cmbTipo.Text = ""
+            cmbTipo.SelectedIndex = -1
             numValor.Value = 0
 
             lblQtd.Text = lstTipo.Items.Count

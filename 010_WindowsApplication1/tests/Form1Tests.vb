@@ -37,6 +37,17 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ABlankTypeIsRefusedAfterABill()
+        Using form = Shown(Of Form1)()
+            Add(form, "Luz", 100)
+            Assert.Equal("", form.cmbTipo.Text)
+            form.numValor.Value = 20
+            Assert.Equal({"Preencha os campos"}, Answer(Sub() form.Button1.PerformClick()))
+            Assert.Equal({"Luz"}, form.lstTipo.Items.Cast(Of String)())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub BillsAreCountedTotalledAndTakenFromTheSalary()
         Using form = WithTwoBills()
             Assert.Equal({"Luz", "Água"}, form.lstTipo.Items.Cast(Of String)())
