@@ -20,7 +20,7 @@ Public Class treino
         If Me.lstNome.SelectedItem <> "" Then
             If MsgBox("Confirma", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Deseja Excluir?") = MsgBoxResult.Yes Then
                 Dim Idade As Integer = lstIdade.SelectedItem
-                Soma = Soma - Convert.ToSingle(numIdade.Value)
+                Soma = Soma - Convert.ToSingle(Idade)
                 ' lstIdade is removed first because it uses lstNome.SelectedIndex, and removing
                 ' from lstNome first would shift that selection.
                 lstIdade.Items.RemoveAt(lstNome.SelectedIndex)

@@ -57,6 +57,16 @@ Public Class TreinoTests
     End Sub
 
     <Fact>
+    Public Sub RemoverTakesOutTheAgeOfTheRowNotTheOneInTheBox()
+        Using form = WithAges(20, 31, 40)
+            ClickName(form, 2)
+            form.numIdade.Value = 10
+            Answer(Sub() form.cmdRemove.PerformClick(), DialogResult.Yes)
+            Assert.Equal("25.50", form.txtMedia.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LimparEmptiesTheResultsAndTurnsTheButtonsBack()
         Using form = WithAges(20, 31)
             ClickName(form, 1)
