@@ -46,10 +46,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub txt_solic_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txt_solic.Validating
+        ' As with the date, the focus is set once its move is done. An incomplete date keeps the
+        ' focus first, or the two fields would take it from each other without end.
         If txt_solic.Text <> "" Then
-            txt_ocorre.Focus()
-        Else
-            txt_solic.Focus()
+            BeginInvoke(New MethodInvoker(AddressOf txt_ocorre.Focus))
+        ElseIf masc_data.MaskCompleted Then
+            BeginInvoke(New MethodInvoker(AddressOf txt_solic.Focus))
         End If
     End Sub
 

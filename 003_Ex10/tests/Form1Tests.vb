@@ -55,6 +55,22 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub TabOutOfSolicitanteMovesOnOnlyWithText()
+        Using form = Shown(Of Form1)()
+            form.masc_data.Text = "12032026"
+            form.txt_solic.Focus()
+            Application.DoEvents()
+            form.SelectNextControl(form.txt_solic, True, True, True, True)
+            Application.DoEvents()
+            Assert.Same(form.txt_solic, form.ActiveControl)
+            form.txt_solic.Text = "ANA"
+            form.SelectNextControl(form.txt_solic, True, True, True, True)
+            Application.DoEvents()
+            Assert.Same(form.txt_ocorre, form.ActiveControl)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EnterInOcorrenciaAddsAPendingRowWithItsPriority()
         Using form = WithThreeCalls()
             Dim first = form.lv_1.Items(0)
