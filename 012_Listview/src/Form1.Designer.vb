@@ -182,7 +182,7 @@ Partial Class Form1
         Me.Label5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label5.Location = New System.Drawing.Point(390, 194)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(92, 13)
+        Me.Label5.Size = New System.Drawing.Size(92, 15)
         Me.Label5.TabIndex = 10
         '
         'Form1
