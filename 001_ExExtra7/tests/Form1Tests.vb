@@ -34,6 +34,10 @@ Public Class Form1Tests
         Using form = Shown(Of Form1)()
             form.dtpNascimento.Value = Date.Today.AddYears(-30)
             Assert.Equal("30", form.txt_idade.Text)
+            form.dtpNascimento.Value = Date.Today.AddYears(-25).AddMonths(1)
+            Assert.Equal("24", form.txt_idade.Text)
+            form.dtpNascimento.Value = Date.Today.AddYears(-25).AddDays(1)
+            Assert.Equal("24", form.txt_idade.Text)
             Dim holidays = {(12, 25, "Natal!"), (1, 1, "Ano Novo"), (9, 7, "Independência!"), (11, 15, "Proclamação da República"), (4, 19, "Dia do Índio!"), (4, 20, "")}
             For Each holiday In holidays
                 form.dtpNascimento.Value = New Date(2000, holiday.Item1, holiday.Item2)
@@ -56,13 +60,12 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub AdicionarAndEstatisticaFillTheStatistics()
+    Public Sub AdicionarFillsTheStatistics()
         Using form = Shown(Of Form1)()
             Add(form, "ANA", "20", False, "Casado(a)")
             Add(form, "BRUNO", "31", True, "Solteiro(a)")
             Assert.Equal({"ANA", "BRUNO"}, Rows(form.lstNome))
             Assert.Equal({"Feminino", "Masculino"}, Rows(form.lstSexo))
-            form.bt_estat.PerformClick()
             Assert.Equal({"1", "1", "25.5", "1", "1", "0", "50", "50", "0"}, Statistics(form))
         End Using
     End Sub

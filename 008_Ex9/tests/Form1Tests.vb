@@ -9,22 +9,22 @@ Public Class Form1Tests
         Return form
     End Function
 
-    Private Shared Sub Add(ByVal form As Form1, ByVal name As String, ByVal month As String, ByVal amount As String, ByVal paid As Boolean)
+    Private Shared Sub Add(ByVal form As Form1, ByVal name As String, ByVal month As String, ByVal amount As String, ByVal paid As Boolean, ByVal dueDate As Date)
         form.txt_despesa.Text = name
         form.txt_mes.Clear()
         Press(form.txt_mes, month)
         form.masc_valor.Clear()
         Press(form.masc_valor, amount)
-        form.dtp_venc.Value = Due
+        form.dtp_venc.Value = dueDate
         form.Chx_pago.Checked = paid
         form.bt_add.PerformClick()
     End Sub
 
-    ''' <summary>Luz, month 1, 100, paid, and Água, month 1, 50, not paid, both due on Due.</summary>
+    ''' <summary>Luz, month 1, 100, paid, due on Due, and Água, month 1, 50, not paid, due a day later.</summary>
     Private Shared Function WithTwoExpenses() As Form1
         Dim form = Opened()
-        Add(form, "Luz", "1", "100", True)
-        Add(form, "Água", "1", "50", False)
+        Add(form, "Luz", "1", "100", True, Due)
+        Add(form, "Água", "1", "50", False, Due.AddDays(1))
         Return form
     End Function
 
@@ -88,9 +88,9 @@ Public Class Form1Tests
     <Fact>
     Public Sub PesquisarListsTheExpensesDueThatDay()
         Using form = WithTwoExpenses()
-            form.dtp_data.Value = Due
+            form.dtp_data.Value = Due.AddDays(1)
             form.bt_pesquisar.PerformClick()
-            Assert.Equal({"Luz Paga", "Água Não Paga"}, form.lb_2.Items.Cast(Of String)())
+            Assert.Equal({"Água Não Paga"}, form.lb_2.Items.Cast(Of String)())
         End Using
     End Sub
 
