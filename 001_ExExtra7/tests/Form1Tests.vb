@@ -9,6 +9,14 @@ Public Class Form1Tests
         form.btnAdicionar.PerformClick()
     End Sub
 
+    ''' <summary>ANA, 20, woman, married, and BRUNO, 31, man, single.</summary>
+    Private Shared Function WithTwoPeople() As Form1
+        Dim form = Shown(Of Form1)()
+        Add(form, "ANA", "20", False, "Casado(a)")
+        Add(form, "BRUNO", "31", True, "Solteiro(a)")
+        Return form
+    End Function
+
     Private Shared Function Statistics(ByVal form As Form1) As String()
         Return {form.txt_mulheres.Text, form.txt_homens.Text, form.txt_mediaidade.Text, form.txt_casados.Text, form.qtd_solteiros.Text,
                 form.qtd_divorciados.Text, form.txt_pcasados.Text, form.txt_psolteiros.Text, form.txt_pdivorciados.Text}
@@ -61,9 +69,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AdicionarFillsTheStatistics()
-        Using form = Shown(Of Form1)()
-            Add(form, "ANA", "20", False, "Casado(a)")
-            Add(form, "BRUNO", "31", True, "Solteiro(a)")
+        Using form = WithTwoPeople()
             Assert.Equal({"ANA", "BRUNO"}, Rows(form.lstNome))
             Assert.Equal({"Feminino", "Masculino"}, Rows(form.lstSexo))
             Assert.Equal({"1", "1", "25.5", "1", "1", "0", "50", "50", "0"}, Statistics(form))
@@ -72,9 +78,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SelectingARowInAnyListSelectsItInAllFour()
-        Using form = Shown(Of Form1)()
-            Add(form, "ANA", "20", False, "Casado(a)")
-            Add(form, "BRUNO", "31", True, "Solteiro(a)")
+        Using form = WithTwoPeople()
             Assert.False(form.btnRemover.Enabled)
             For Each list In {form.lstNome, form.lstIdade, form.lstSexo, form.lstEstCiv}
                 list.SelectedIndex = 1
