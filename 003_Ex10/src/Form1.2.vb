@@ -17,6 +17,8 @@ Partial Public Class Form1
         _UserMath = New UserMath(100)
 
         drawSetup()
+        _Pen.Dispose()
+        _Graphic.Dispose()
 
     End Sub
 

@@ -44,6 +44,7 @@ Partial Class Form1
         Me.txt_qtdocorre = New System.Windows.Forms.TextBox
         Me.masc_data = New System.Windows.Forms.MaskedTextBox
         Me.lbl_hora = New System.Windows.Forms.Label
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
         '
         'txt_solic
@@ -229,6 +230,11 @@ Partial Class Form1
         Me.lbl_hora.TabIndex = 10
         Me.lbl_hora.Text = "Label8"
         '
+        'Timer1
+        '
+        Me.Timer1.Enabled = True
+        Me.Timer1.Interval = 1000
+        '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -281,5 +287,6 @@ Partial Class Form1
     Friend WithEvents lbl_hora As System.Windows.Forms.Label
     Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
 
 End Class

@@ -91,7 +91,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub lbl_hora_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_hora.TextChanged
+    Private Sub lbl_hora_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_hora.TextChanged, Timer1.Tick
         lbl_hora.Text = DateTime.Now.ToLongTimeString
     End Sub
 

@@ -77,6 +77,15 @@ Public Class Form1Tests
             Assert.Equal({form.lbl_hora.Text, "ANA", "queda de energia", "X"}, first.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(cell) cell.Text))
             Assert.Equal({0, 1, 0}, form.lv_1.Items.Cast(Of ListViewItem)().Select(Function(row) row.ImageIndex))
             Assert.Equal({"3", "3", "2", "1"}, Counts(form))
+
+            ' The clock goes on while the form stays open, and a later call takes its time.
+            Dim opened = form.lbl_hora.Text
+            Dim later = Date.Now.AddSeconds(1.5)
+            Do While Date.Now < later
+                Application.DoEvents()
+            Loop
+            AddCall(form, "DAN", False)
+            Assert.NotEqual(opened, form.lv_1.Items(3).Text)
         End Using
     End Sub
 
