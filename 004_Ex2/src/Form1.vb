@@ -21,6 +21,12 @@ Public Class Form1
     End Sub
 
     ' LOSTFOCUS DOS CAMPOS PREENCHIDOS
+    ''' <summary>
+    ''' True while a field's warning is open: the field that the message box or the focus coming
+    ''' back takes it from is then not checked, or the warnings would go on without end.
+    ''' </summary>
+    Dim avisando As Boolean
+
     Private Sub mtxt_data_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles mtxt_data.LostFocus
         If mtxt_data.MaskCompleted = False Then
         Else
@@ -30,46 +36,58 @@ Public Class Form1
     Private Sub mtxt_hora_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles mtxt_hora.LostFocus
         ' MaskCompleted is False while any required mask position is empty, e.g. "12:3_". Focus
         ' then goes back to the field.
-        If mtxt_hora.MaskCompleted = False Then
+        If mtxt_hora.MaskCompleted = False And Not avisando Then
+            avisando = True
             MessageBox.Show("Preencha o campo hora", "Aviso")
 
             mtxt_hora.Focus()
+            avisando = False
         End If
     End Sub
 
     Private Sub mtxt_num_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles mtxt_num.LostFocus
-        If mtxt_num.MaskCompleted = False Then
+        If mtxt_num.MaskCompleted = False And Not avisando Then
+            avisando = True
             MessageBox.Show("Preencha o campo", "Aviso")
             mtxt_num.Focus()
+            avisando = False
         End If
     End Sub
 
     Private Sub mtxt_cpf_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles mtxt_cpf.LostFocus
-        If mtxt_cpf.MaskCompleted = False Then
+        If mtxt_cpf.MaskCompleted = False And Not avisando Then
+            avisando = True
             MessageBox.Show("Preencha o campo", "Aviso")
             mtxt_cpf.Focus()
+            avisando = False
         End If
     End Sub
 
     Private Sub txt_nome_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_nome.LostFocus
         ' Only an empty string fails. Spaces count as filled.
-        If txt_nome.Text = "" Then
+        If txt_nome.Text = "" And Not avisando Then
+            avisando = True
             MessageBox.Show("Não vai pô nome não Zé?!")
             txt_nome.Focus()
+            avisando = False
         End If
     End Sub
 
     Private Sub txt_origem_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_origem.LostFocus
-        If txt_origem.Text = "" Then
+        If txt_origem.Text = "" And Not avisando Then
+            avisando = True
             MessageBox.Show("Preencha o campo Zé")
             txt_origem.Focus()
+            avisando = False
         End If
     End Sub
 
     Private Sub txt_destino_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_destino.LostFocus
-        If txt_destino.Text = "" Then
+        If txt_destino.Text = "" And Not avisando Then
+            avisando = True
             MessageBox.Show("Preenche Zé!")
             txt_destino.Focus()
+            avisando = False
         End If
     End Sub
 
@@ -82,13 +100,15 @@ Public Class Form1
     'Seleção dos com RadioButtons
     Private Sub rdb_nac_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdb_nac.CheckedChanged
         ' The relative path is resolved against the current working directory. A missing file
-        ' throws here.
+        ' throws here. The picture shown before is freed, and its file with it.
+        If pb_1.Image IsNot Nothing Then pb_1.Image.Dispose()
         pb_1.Image = Image.FromFile("avioes/nacional.jpg") 'imagem 204x156
         pb_1.Visible = True 'torna visível
         txt_limitepeso.Text = "80 Kg" 'peso
     End Sub
 
     Private Sub rdb_inter_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdb_inter.CheckedChanged
+        If pb_1.Image IsNot Nothing Then pb_1.Image.Dispose()
         pb_1.Image = Image.FromFile("avioes/internacional.jpg")
         pb_1.Visible = True
         txt_limitepeso.Text = "160 Kg"

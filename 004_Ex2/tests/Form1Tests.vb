@@ -35,6 +35,18 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AnIncompleteOrEmptyFieldSaysSoAndTakesTheFocusBack()
+        ' Leaving for another empty field warns of the one left alone, and only once. The hour is
+        ' then filled, or closing the form would warn again.
+        Using form = Shown(Of Form1)()
+            form.mtxt_hora.Focus()
+            form.mtxt_hora.Text = "12"
+            Dim said = Answer(Sub() form.mtxt_num.Focus())
+            Dim focused = form.ActiveControl
+            form.mtxt_hora.Text = "1230"
+            Assert.Equal({"Preencha o campo hora"}, said)
+            Assert.Same(form.mtxt_hora, focused)
+        End Using
+
         Dim messages = {"Preencha o campo hora", "Preencha o campo", "Preencha o campo", "Não vai pô nome não Zé?!", "Preencha o campo Zé", "Preenche Zé!"}
         For n = 0 To messages.Length - 1
             Using form = Shown(Of Form1)()
