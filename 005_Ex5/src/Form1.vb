@@ -1,5 +1,6 @@
 Public Class Form1
-    Dim quatronotas, soma, media, mainot, qa, qr As Integer
+    Dim quatronotas, media, mainot, qa, qr As Integer
+    Dim soma As Single
     ''' <summary>
     ''' Starts at the top of the grade range so the first average always becomes the lowest. mainot
     ''' starts at 0 for the same reason.
@@ -36,6 +37,11 @@ Public Class Form1
             MessageBox.Show("Digite um Nota", "Erro", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txt_nota.Focus()
             Exit Sub
+        ElseIf txt_nota.Text < 0 Or txt_nota.Text > 100 Then
+            MessageBox.Show("Digite uma Nota de 0 a 100!", "Erro", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            txt_nota.SelectAll()
+            txt_nota.Focus()
+            Exit Sub
         End If
         Dim n As Single = txt_nota.Text
         quatronotas = quatronotas + 1
@@ -45,7 +51,7 @@ Public Class Form1
             lb_1.Items.Add(txt_nota.Text)
             txt_nota.Focus()
             txt_nota.SelectAll()
-            ' soma is an Integer, so a fractional grade is rounded as it is added to the total.
+            ' soma is a Single, so a fractional grade is added to the total as it is.
             soma = soma + n
             If quatronotas = 4 Then
                 quatronotas = 0

@@ -30,6 +30,11 @@ Public Class Form1Tests
                 Dim said = Answer(Sub() form.txt_media.Focus())
                 Assert.Equal(If(entry.Item2 Is Nothing, {}, {entry.Item2}), said)
             Next
+
+            ' Adicionar checks the range too, as Enter on the form clicks it without leaving the box.
+            form.txt_nota.Text = "101"
+            Assert.Equal({"Digite uma Nota de 0 a 100!"}, Answer(Sub() form.bt_adiciona.PerformClick()))
+            Assert.Empty(form.lb_1.Items)
         End Using
     End Sub
 
