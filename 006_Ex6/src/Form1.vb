@@ -67,7 +67,7 @@ Public Class Form1
 
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' Age 18 to 20 gives -5, 21 to 35 gives -1, and 36 or over gives +1.
+        ' Age 18 to 20 gives -5, 21 to 35 gives -1, 36 or over gives +1, and under 18 gives 0.
         If txt_idade.Text >= 18 And txt_idade.Text <= 20 Then
             pontos4 = -5
         Else
@@ -76,6 +76,8 @@ Public Class Form1
             Else
                 If txt_idade.Text >= 36 Then
                     pontos4 = 1
+                Else
+                    pontos4 = 0
                 End If
             End If
         End If

@@ -68,10 +68,12 @@ Public Class Form1Tests
             Assert.False(form.cbx_info.Checked)
             Assert.Equal(0, form.Nud_nota.Value)
 
+            ' A second candidate, aged 16, takes no age points from the first.
             Fill(form)
+            form.dtp_nasc.Value = Date.Today.AddYears(-16)
             form.Nud_nota.Value = 60
             form.Button1.PerformClick()
-            Assert.Equal("17", form.txt_pontos.Text)
+            Assert.Equal("18", form.txt_pontos.Text)
             Assert.Equal("Reprovado", form.txt_status.Text)
         End Using
     End Sub
