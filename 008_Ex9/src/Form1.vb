@@ -103,9 +103,9 @@ Public Class Form1
 
     End Sub
 
-    Private Sub txt_mes_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_mes.KeyPress, masc_valor.KeyPress
-        ' Shared by txt_mes and masc_valor. Keys that are not in the allowed set are swallowed.
-        If Not (Char.IsNumber(e.KeyChar) Or e.KeyChar = ChrW(Keys.Back) Or e.KeyChar = ChrW(Keys.Delete) Or e.KeyChar = ChrW(Keys.Tab) Or e.KeyChar = ChrW(Keys.Enter)) Then
+    Private Sub txt_mes_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_mes.KeyPress
+        ' Keys that are not in the allowed set are swallowed. The Delete key types no character.
+        If Not (Char.IsNumber(e.KeyChar) Or e.KeyChar = ChrW(Keys.Back) Or e.KeyChar = ChrW(Keys.Tab) Or e.KeyChar = ChrW(Keys.Enter)) Then
             e.Handled = True
         Else
             ' Enter moves on only once a month has been typed.
@@ -131,7 +131,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub masc_valor_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub masc_valor_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles masc_valor.KeyPress
         If Not (Char.IsNumber(e.KeyChar) Or e.KeyChar = ChrW(Keys.Back) Or e.KeyChar = ChrW(Keys.Enter)) Then
             e.Handled = True
         Else
@@ -151,6 +151,11 @@ Public Class Form1
 
 
     Private Sub bt_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_add.Click
+        ' An empty name would end the list there, and an empty month or amount is no number.
+        If txt_despesa.Text = "" Or txt_mes.Text = "" Or masc_valor.Text = "" Then
+            MessageBox.Show("Digite Novamente!", "Erro", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         If Chx_pago.Checked Then
             vetadd(txt_despesa.Text, txt_mes.Text, masc_valor.Text, dtp_venc.Value.Date, 1)
         Else
@@ -206,6 +211,10 @@ Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_atu.Click
         If lb_1.SelectedIndex < 0 Then
+            Exit Sub
+        End If
+        If txt_despesa.Text = "" Or txt_mes.Text = "" Or masc_valor.Text = "" Then
+            MessageBox.Show("Digite Novamente!", "Erro", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
         despesas(lb_1.SelectedIndex, 1) = txt_despesa.Text

@@ -37,6 +37,16 @@ Public Class Form1Tests
         Using form = WithTwoExpenses()
             Assert.Equal({"Luz", "Água"}, form.lb_1.Items.Cast(Of String)())
             Assert.Equal({"100", "1", "50", "1", "150", "2"}, Totals(form))
+
+            ' An expense without a name, month or amount is refused, when added or updated.
+            For Each blank In {"name", "month", "amount"}
+                Assert.Equal({"Digite Novamente!"}, Answer(Sub() Add(form, If(blank = "name", "", "Gás"), If(blank = "month", "", "2"), If(blank = "amount", "", "30"), False, Due)))
+            Next
+            form.lb_1.SelectedIndex = 0
+            form.txt_despesa.Text = ""
+            Assert.Equal({"Digite Novamente!"}, Answer(Sub() form.bt_atu.PerformClick()))
+            Add(form, "Gás", "2", "30", False, Due)
+            Assert.Equal({"Luz", "Água", "Gás"}, form.lb_1.Items.Cast(Of String)())
         End Using
     End Sub
 
@@ -53,8 +63,8 @@ Public Class Form1Tests
     <Fact>
     Public Sub MonthAndAmountTakeOnlyDigits()
         Using form = Opened()
-            Press(form.txt_mes, "1a")
-            Press(form.masc_valor, "5x0")
+            Press(form.txt_mes, "1a.")
+            Press(form.masc_valor, "5x.0")
             Assert.Equal("1", form.txt_mes.Text)
             Assert.Equal("50", form.masc_valor.Text)
         End Using
