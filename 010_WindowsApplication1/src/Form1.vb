@@ -5,7 +5,7 @@
 Public Class Form1
     Dim soma As Single
     Dim pegaValor As Single
-    Dim saldo As Integer
+    Dim saldo As Single
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         label1.Text = Format(Date.Today, "MMMM")
@@ -33,18 +33,19 @@ Public Class Form1
 
             lblQtd.Text = lstTipo.Items.Count
             lblTP.Text = soma
-            saldo = CInt(numSal.Value) - soma
+            saldo = numSal.Value - soma
             lblSaldo.Text = saldo
         End If
     End Sub
 
-    Private Sub lstTipo_Click(sender As Object, e As EventArgs) Handles lstTipo.Click
-        ' Mirror the selection so both lists mark the same bill, and keep its amount for removal.
+    Private Sub lstTipo_Click(sender As Object, e As EventArgs) Handles lstTipo.Click, lstTipo.KeyUp
+        ' Mirror the selection so both lists mark the same bill, and keep its amount for removal;
+        ' the arrow keys move it too.
         lstValor.SelectedIndex = lstTipo.SelectedIndex
         pegaValor = lstValor.SelectedItem
     End Sub
 
-    Private Sub lstValor_Click(sender As Object, e As EventArgs) Handles lstValor.Click
+    Private Sub lstValor_Click(sender As Object, e As EventArgs) Handles lstValor.Click, lstValor.KeyUp
 
         lstTipo.SelectedIndex = lstValor.SelectedIndex
         pegaValor = lstValor.SelectedItem

@@ -53,7 +53,7 @@ Public Class Form1Tests
             Assert.Equal({"Luz", "Água"}, form.lstTipo.Items.Cast(Of String)())
             Assert.Equal("2", form.lblQtd.Text)
             Assert.Equal("150.5", form.lblTP.Text)
-            Assert.Equal("850", form.lblSaldo.Text)
+            Assert.Equal("849.5", form.lblSaldo.Text)
         End Using
     End Sub
 
@@ -72,14 +72,17 @@ Public Class Form1Tests
     <Fact>
     Public Sub RemoverTakesTheBillOutOfBothListsTheTotalAndTheBalance()
         Using form = WithTwoBills()
-            form.lstTipo.SelectedIndex = 0
+            form.lstTipo.SelectedIndex = 1
             Raise(form.lstTipo, "Click")
+            ' The arrow key takes the selection back up to Luz.
+            form.lstValor.SelectedIndex = 0
+            Raise(form.lstValor, "KeyUp", New KeyEventArgs(Keys.Up))
             form.Button2.PerformClick()
             Assert.Equal({"Água"}, form.lstTipo.Items.Cast(Of String)())
             Assert.Equal(1, form.lstValor.Items.Count)
             Assert.Equal("1", form.lblQtd.Text)
             Assert.Equal("50.5", form.lblTP.Text)
-            Assert.Equal("950", form.lblSaldo.Text)
+            Assert.Equal("949.5", form.lblSaldo.Text)
         End Using
     End Sub
 End Class
