@@ -5,7 +5,7 @@ Public Class Form1
     Private Sub txt_nome_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_nome.KeyPress, txt_feri.KeyPress
         If Not (Char.IsLetter(e.KeyChar) Or e.KeyChar = ControlChars.Back Or e.KeyChar = " "c) Then
             e.Handled = True
-            txt_nome.Focus()
+            CType(sender, Control).Focus()
         End If
     End Sub
 
