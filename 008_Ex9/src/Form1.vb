@@ -150,10 +150,20 @@ Public Class Form1
     End Sub
 
 
-    Private Sub bt_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_add.Click
-        ' An empty name would end the list there, and an empty month or amount is no number.
+    ''' <summary>
+    ''' Says so when the name, month or amount is empty: an empty name would end the list there,
+    ''' and an empty month or amount is no number.
+    ''' </summary>
+    Private Function campovazio() As Boolean
         If txt_despesa.Text = "" Or txt_mes.Text = "" Or masc_valor.Text = "" Then
             MessageBox.Show("Digite Novamente!", "Erro", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return True
+        End If
+        Return False
+    End Function
+
+    Private Sub bt_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_add.Click
+        If campovazio() Then
             Exit Sub
         End If
         If Chx_pago.Checked Then
@@ -213,8 +223,7 @@ Public Class Form1
         If lb_1.SelectedIndex < 0 Then
             Exit Sub
         End If
-        If txt_despesa.Text = "" Or txt_mes.Text = "" Or masc_valor.Text = "" Then
-            MessageBox.Show("Digite Novamente!", "Erro", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        If campovazio() Then
             Exit Sub
         End If
         despesas(lb_1.SelectedIndex, 1) = txt_despesa.Text
