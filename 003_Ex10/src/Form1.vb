@@ -4,8 +4,7 @@ Partial Public Class Form1
 
     'Pula da Data para Solicitante ao teclar Enter
     Private Sub masc_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles masc_data.KeyPress
-        ' Chr(13) is the Enter key.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             If masc_data.Text = "" Then
                 masc_data.Focus()
             Else : txt_solic.Focus()
@@ -30,7 +29,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub txt_solic_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_solic.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             If txt_solic.Text = "" Then
                 txt_solic.Focus()
             Else : txt_ocorre.Focus()
@@ -152,7 +151,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub txt_ocorre_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_ocorre.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' New calls always start pending ("X"); total, pending and priority counts all change,
             ' so both recounts run.
             lvadd(lbl_hora.Text, txt_solic.Text, txt_ocorre.Text, "X", cbx_prio)
