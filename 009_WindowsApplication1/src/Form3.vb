@@ -1,9 +1,6 @@
 Public Class Form3
 
-    ''' <summary>
-    ''' Handles btnFechar, not Button1, despite the name.
-    ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFechar.Click
+    Private Sub btnFechar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFechar.Click
         frm3.Dispose()
         frm3 = Nothing
     End Sub
@@ -17,7 +14,7 @@ Public Class Form3
 
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' x lives in Module1, so the count survives closing and reopening this window.
         x = x + 1
         Label1.Text = x
