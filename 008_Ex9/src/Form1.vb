@@ -219,7 +219,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_atu.Click
+    Private Sub bt_atu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_atu.Click
         If lb_1.SelectedIndex < 0 Then
             Exit Sub
         End If
