@@ -44,8 +44,8 @@ Public Class Form1
     ''' statistics are redone on every change to the lists.
     ''' </summary>
     Private Sub bt_estat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdicionar.Click, bt_estat.Click
-        Dim S, H As Integer
-        Dim Soma As Double
+        Dim casados, H As Integer
+        Dim soma As Double
         Dim M, solt, divor As Integer
         For i = 0 To lstSexo.Items.Count - 1
             If lstSexo.Items(i) = "Feminino" Then
@@ -73,10 +73,10 @@ Public Class Form1
             ' These strings must match the cbx_estciv items exactly, or a person is counted under
             ' no status.
             If lstEstCiv.Items(i) = "Casado(a)" Then
-                S = S + 1
+                casados = casados + 1
             End If
         Next
-        txt_casados.Text = S
+        txt_casados.Text = casados
 
 
         For i = 0 To lstEstCiv.Items.Count - 1
@@ -95,10 +95,10 @@ Public Class Form1
         qtd_divorciados.Text = divor
 
         ' With 1 married person out of 4, this gives 25.
-        txt_pcasados.Text = (S * 100) / Int(lstEstCiv.Items.Count)
+        txt_pcasados.Text = (casados * 100) / lstEstCiv.Items.Count
 
-        txt_psolteiros.Text = (solt * 100) / Int(lstEstCiv.Items.Count)
-        txt_pdivorciados.Text = (divor * 100) / Int(lstEstCiv.Items.Count)
+        txt_psolteiros.Text = (solt * 100) / lstEstCiv.Items.Count
+        txt_pdivorciados.Text = (divor * 100) / lstEstCiv.Items.Count
 
     End Sub
 
