@@ -51,18 +51,18 @@ Public Class Form1
 
         End If
     End Sub
-    Dim pontos, pontos2, pontos3, pontos4, a As Integer
+    Dim pontos, pontos2, pontos3, pontos4, pontoshabilidades As Integer
     ''' <summary>
     ''' Each skill box moves the bonus by 2 either way. After the reset to zero, four boxes give
     ''' from -8 to +8, and two checked with two unchecked give 0.
     ''' </summary>
-    Private Sub dnp3(ByVal checkbox As CheckBox)
+    Private Sub pontuahabilidade(ByVal checkbox As CheckBox)
         If checkbox.Checked = True Then
-            a += 2
+            pontoshabilidades += 2
         Else
-            a -= 2
+            pontoshabilidades -= 2
         End If
-        txt_pontos.Text = pontos + pontos2 + a + pontos3 + pontos4
+        txt_pontos.Text = pontos + pontos2 + pontoshabilidades + pontos3 + pontos4
     End Sub
 
 
@@ -132,14 +132,14 @@ Public Class Form1
             pontos3 = 0
         End If
 
-        a = 0
-        dnp3(cbx_info)
-        dnp3(cbx_ingles)
-        dnp3(cbx_espanhol)
-        dnp3(cbx_adm)
+        pontoshabilidades = 0
+        pontuahabilidade(cbx_info)
+        pontuahabilidade(cbx_ingles)
+        pontuahabilidade(cbx_espanhol)
+        pontuahabilidade(cbx_adm)
         ' Example: age 25 (-1), Técnico (3), Casado (5), Brasileiro (10) and two of four skills
         ' (0) make 17, so a grade of 70 passes.
-        txt_pontos.Text = pontos + pontos2 + a + pontos3 + pontos4
+        txt_pontos.Text = pontos + pontos2 + pontoshabilidades + pontos3 + pontos4
         If Nud_nota.Value >= 70 And txt_pontos.Text >= 15 Then
             txt_status.Text = "Aprovado"
             txt_status.ForeColor = Color.Blue
