@@ -126,12 +126,6 @@ Public Class Form1
 
         End If
 
-        If cbx_bras.Checked = True Then
-            pontos3 = 10
-        Else
-            pontos3 = 0
-        End If
-
         pontoshabilidades = 0
         pontuahabilidade(cbx_info)
         pontuahabilidade(cbx_ingles)
