@@ -10,7 +10,7 @@ Public Class treino
         lstIdade.Items.Add(numIdade.Value)
         cmdLimpar_Click(sender, e)
         txtQtd.Text = lstNome.Items.Count
-        Soma = Soma + Convert.ToSingle(numIdade.Value)
+        Soma = Soma + numIdade.Value
         ' Ages 20 and 31 give Soma 51, shown to two decimals as 25.50.
         txtMedia.Text = FormatNumber(Soma / lstIdade.Items.Count, 2)
     End Sub
@@ -20,7 +20,7 @@ Public Class treino
         If Me.lstNome.SelectedItem <> "" Then
             If MsgBox("Confirma", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Deseja Excluir?") = MsgBoxResult.Yes Then
                 Dim Idade As Integer = lstIdade.SelectedItem
-                Soma = Soma - Convert.ToSingle(Idade)
+                Soma = Soma - Idade
                 ' lstIdade is removed first because it uses lstNome.SelectedIndex, and removing
                 ' from lstNome first would shift that selection.
                 lstIdade.Items.RemoveAt(lstNome.SelectedIndex)
